@@ -1,3 +1,4 @@
+Imports System.Net
 Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -15,6 +16,25 @@ Friend Module Ui
             Application.DoEvents()
             Threading.Thread.Sleep(10)
         End While
+    End Sub
+
+    ''' <summary>Opens the main window and waits for its generated start page.</summary>
+    Function StartBrowser() As webbrowser
+        Dim browser As New webbrowser()
+        browser.Show()
+        WaitFor(Function() browser.Text = "MitaTec: Example Software" AndAlso browser.Navbar.Text = "about:blank", "the start page")
+        Return browser
+    End Function
+
+    Function Page(ByVal browser As webbrowser) As System.Windows.Forms.WebBrowser
+        Return CType(browser.Controls("Browser"), System.Windows.Forms.WebBrowser)
+    End Function
+
+    ''' <summary>Types an address into the address box, presses GO and waits for the page's title.</summary>
+    Sub Visit(ByVal browser As webbrowser, ByVal address As String, ByVal title As String)
+        browser.Navbar.Text = address
+        browser.btn_go.PerformClick()
+        WaitFor(Function() browser.Text = "MitaTec: " & title, title)
     End Sub
 
     Function OpenForm(Of T As Form)() As T
@@ -64,5 +84,34 @@ Friend Module Ui
 
     Private Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Controls(c)))
+    End Function
+End Module
+
+''' <summary>Serves the pages a.html and b.html on 127.0.0.1 and counts the requests for each.</summary>
+Friend Module Site
+    Friend ReadOnly Hits As New Concurrent.ConcurrentDictionary(Of String, Integer)
+    Friend ReadOnly Address As String = Serve()
+
+    Private Function Serve() As String
+        Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Dim listener As New HttpListener()
+        listener.Prefixes.Add("http://127.0.0.1:" & port & "/")
+        listener.Start()
+        Dim thread As New Threading.Thread(
+            Sub()
+                While True
+                    Dim context As HttpListenerContext = listener.GetContext()
+                    Dim name As String = context.Request.Url.AbsolutePath.Trim("/"c)
+                    Hits.AddOrUpdate(name, 1, Function(key, n) n + 1)
+                    Dim body As Byte() = Text.Encoding.UTF8.GetBytes("<html><head><title>Page " & name.ToUpper()(0) & "</title></head><body>Text of " & name & "</body></html>")
+                    context.Response.OutputStream.Write(body, 0, body.Length)
+                    context.Response.Close()
+                End While
+            End Sub) With {.IsBackground = True}
+        thread.Start()
+        Return "127.0.0.1:" & port & "/"
     End Function
 End Module

@@ -1,0 +1,66 @@
+Public Class BrowsingTests
+
+    <Fact>
+    Public Sub OpensOnTheGeneratedStartPage()
+        Using browser As webbrowser = StartBrowser()
+            Dim text As String = Page(browser).DocumentText
+            Assert.Contains("<legend>Network Information</legend>", text)
+            Assert.Contains("<legend>System Information</legend>", text)
+            Assert.Contains("<legend>Product Information</legend>", text)
+            Assert.Contains(System.Net.Dns.GetHostName(), text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GoLoadsAnAddressTypedWithoutHttp()
+        Using browser As webbrowser = StartBrowser()
+            Visit(browser, Site.Address & "a.html", "Page A")
+            Assert.Equal("http://" & Site.Address & "a.html", browser.Navbar.Text)
+            Assert.Contains("Text of a.html", Page(browser).DocumentText)
+            Assert.Equal("Status: Done", browser.StatusLabel.Text)
+            Assert.Equal(" Encryption Level: Insecure", browser.EncryptionLevelLabel.Text)
+            Assert.Equal(" Protocal: http", browser.ProtocolLabel.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LastViewedShiftsOnEachGoAndOpensEntryOne()
+        Using browser As webbrowser = StartBrowser()
+            Dim start As String = browser.LastViewedOneMenuItem2.Text.Remove(0, 3)
+            Visit(browser, Site.Address & "a.html", "Page A")
+            Visit(browser, Site.Address & "b.html", "Page B")
+            Assert.Equal("1: http://" & Site.Address & "b.html", browser.LastViewedOneMenuItem2.Text)
+            Assert.Equal("2: http://" & Site.Address & "a.html", browser.LastViewedEntry2.Text)
+            Assert.Equal("3: " & start, browser.LastViewedEntry3.Text)
+
+            Dim hits As Integer = Site.Hits("b.html")
+            browser.Navbar.Text = "elsewhere"
+            browser.LastViewedOneMenuItem2.PerformClick()
+            Assert.Equal("http://" & Site.Address & "b.html", browser.Navbar.Text)
+            WaitFor(Function() Site.Hits("b.html") = hits + 1, "entry 1 to load")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutBlankAndGoBringsBackTheStartPage()
+        Using browser As webbrowser = StartBrowser()
+            Visit(browser, Site.Address & "a.html", "Page A")
+            Visit(browser, "about:blank", "Example Software")
+            Assert.Contains("<legend>System Information</legend>", Page(browser).DocumentText)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HtmlSourceShowsTheCurrentPage()
+        Using browser As webbrowser = StartBrowser()
+            Visit(browser, Site.Address & "a.html", "Page A")
+            browser.SourceToolStripMenuItem.PerformClick()
+            Dim source As html = OpenForm(Of html)()
+            Assert.Equal(Page(browser).DocumentText, source.text_s.Text)
+            Assert.Contains("Text of a.html", source.text_s.Text)
+            Assert.Equal("Page A", source.text_name_s.Text)
+            Assert.Equal("Html Source: Page A", source.Text)
+            source.Close()
+        End Using
+    End Sub
+End Class
