@@ -57,6 +57,7 @@ Partial Public Class webbrowser
         Me.PrintPreviewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.toolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
         Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuStrip2 = New System.Windows.Forms.MenuStrip
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -175,6 +176,7 @@ Partial Public Class webbrowser
         Me.AddressBox = New System.Windows.Forms.ToolStripTextBox
         Me.ToolStripSeparator33 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStrip1.SuspendLayout()
+        Me.MenuStrip2.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -400,8 +402,21 @@ Partial Public Class webbrowser
         Me.ExitToolStripMenuItem1.Size = New System.Drawing.Size(32, 19)
         Me.ExitToolStripMenuItem1.Text = "E&xit"
         '
+        'MenuStrip2
+        '
+        Me.MenuStrip2.BackColor = System.Drawing.SystemColors.Control
+        Me.MenuStrip2.BackgroundImage = Global.WindowsApplication1.My.Resources.Resources.barlong
+        Me.MenuStrip2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.MenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.ViewToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.OptionsToolStripMenuItem, Me.ToolStripSeparator7, Me.ToolStripSeparator12, Me.notesToolStripMenuItem, Me.ToolStripSeparator20, Me.ToolStripTextBox1})
+        Me.MenuStrip2.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip2.Name = "MenuStrip2"
+        Me.MenuStrip2.Size = New System.Drawing.Size(704, 27)
+        Me.MenuStrip2.TabIndex = 1
+        Me.MenuStrip2.Text = "MenuStrip2"
+        '
         'FileToolStripMenuItem
         '
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem3, Me.ExitToolStripMenuItem, Me.ToolStripMenuItem4})
         Me.FileToolStripMenuItem.BackColor = System.Drawing.Color.Transparent
         Me.FileToolStripMenuItem.ForeColor = System.Drawing.Color.White
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
@@ -430,6 +445,7 @@ Partial Public Class webbrowser
         '
         'ViewToolStripMenuItem
         '
+        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator18, Me.ShowMenuToolStripMenuItem, Me.ToolStripMenuItem2, Me.ForwardToolStripMenuItem, Me.BackToolStripMenuItem, Me.RefreshToolStripMenuItem, Me.StopToolStripMenuItem, Me.GoToolStripMenuItem, Me.ToolStripSeparator9, Me.SourceToolStripMenuItem, Me.ToolStripSeparator10, Me.MinimizeToolStripMenuItem, Me.NormalToolStripMenuItem, Me.MazimizeToolStripMenuItem, Me.ToolStripSeparator17})
         Me.ViewToolStripMenuItem.BackColor = System.Drawing.Color.Transparent
         Me.ViewToolStripMenuItem.ForeColor = System.Drawing.Color.White
         Me.ViewToolStripMenuItem.Name = "ViewToolStripMenuItem"
@@ -541,6 +557,7 @@ Partial Public Class webbrowser
         '
         'ToolsToolStripMenuItem
         '
+        Me.ToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem1, Me.InfoToolStripMenuItem1, Me.ToolStripSeparator8, Me.ComputerInformationToolStripMenuItem, Me.HostNameToolStripMenuItem, Me.NetInformationToolStripMenuItem, Me.ToolStripSeparator16, Me.ToolStripMenuItem5, Me.ToolStripSeparator23})
         Me.ToolsToolStripMenuItem.BackColor = System.Drawing.Color.Transparent
         Me.ToolsToolStripMenuItem.ForeColor = System.Drawing.Color.White
         Me.ToolsToolStripMenuItem.Name = "ToolsToolStripMenuItem"
@@ -607,6 +624,7 @@ Partial Public Class webbrowser
         '
         'OptionsToolStripMenuItem
         '
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ThemesToolStripMenuItem, Me.MenuSettingsToolStripMenuItem, Me.ToolStripSeparator13})
         Me.OptionsToolStripMenuItem.BackColor = System.Drawing.Color.Transparent
         Me.OptionsToolStripMenuItem.ForeColor = System.Drawing.Color.White
         Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
@@ -694,9 +712,11 @@ Partial Public Class webbrowser
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.ShortcutsEnabled = False
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(340, 23)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(340, 0)
         '
         'notesToolStripMenuItem
         '
+        Me.notesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator15, Me.popupToolStripMenuItem, Me.LoadToolStripMenuItem1, Me.SaveToolStripMenuItem1, Me.ToolStripSeparator14})
         Me.notesToolStripMenuItem.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.notesToolStripMenuItem.BackColor = System.Drawing.Color.Transparent
         Me.notesToolStripMenuItem.ForeColor = System.Drawing.Color.White
@@ -803,7 +823,7 @@ Partial Public Class webbrowser
         Me.btn_go.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_go.ForeColor = System.Drawing.SystemColors.Control
         Me.btn_go.ImageKey = "(none)"
-        Me.btn_go.Location = New System.Drawing.Point(406, 0)
+        Me.btn_go.Location = New System.Drawing.Point(406, 27)
         Me.btn_go.Margin = New System.Windows.Forms.Padding(0)
         Me.btn_go.Name = "btn_go"
         Me.btn_go.Size = New System.Drawing.Size(35, 25)
@@ -1246,7 +1266,6 @@ Partial Public Class webbrowser
         Me.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.AutoSize = True
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(704, 382)
         Me.Controls.Add(Me.btn_go)
@@ -1255,6 +1274,7 @@ Partial Public Class webbrowser
         Me.Controls.Add(Me.PrimaryBrowser)
         Me.Controls.Add(Me.SecondaryBrowser)
         Me.Controls.Add(Me.ToolStrip1)
+        Me.Controls.Add(Me.MenuStrip2)
         Me.DoubleBuffered = True
         Me.ForeColor = System.Drawing.Color.SlateGray
         Me.HelpButton = True
@@ -1268,6 +1288,8 @@ Partial Public Class webbrowser
         Me.ToolStrip1.PerformLayout()
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
+        Me.MenuStrip2.ResumeLayout(False)
+        Me.MenuStrip2.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -1391,6 +1413,7 @@ Partial Public Class webbrowser
     Friend WithEvents LeftToolStripPanel As System.Windows.Forms.ToolStripPanel
     Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MenuStrip2 As System.Windows.Forms.MenuStrip
     Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddressBox As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents FullModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
