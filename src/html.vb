@@ -30,7 +30,7 @@ Public Class html
         Me.text_name_s.Text = saveFileDialog.FileName
     End Sub
 
-    Private Sub btn_load_s_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btn_load_s_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_load_s.Click
         Dim fileName As StreamReader
         Dim openFileDialog As New OpenFileDialog()
 

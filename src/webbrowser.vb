@@ -101,7 +101,7 @@ Partial Public Class webbrowser
         ToolStripTextBox1.Visible = False
     End Sub
 
-    Private Sub ComputerInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComputerInformationToolStripMenuItem.Click
+    Private Sub ComputerInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComputerInformationToolStripMenuItem.Click, OtherToolStripMenuItem.Click
         'Computer Information
         Dim OS As String = My.Computer.Info.OSVersion.ToString
         Dim OSP As String = My.Computer.Info.OSPlatform.ToString
@@ -203,11 +203,11 @@ Partial Public Class webbrowser
         End If
     End Sub
 
-    Private Sub StopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopToolStripMenuItem.Click
+    Private Sub StopToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopToolStripMenuItem.Click, btn_stoppage.Click
         Browser.Stop()
     End Sub
 
-    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
+    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click, btn_refreshpage.Click
         Browser.Refresh()
     End Sub
 
@@ -215,15 +215,15 @@ Partial Public Class webbrowser
         Browser.GoBack()
     End Sub
 
-    Private Sub ForwardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForwardToolStripMenuItem.Click
+    Private Sub ForwardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForwardToolStripMenuItem.Click, btn_goforward.Click
         Browser.GoForward()
     End Sub
 
-    Private Sub popupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles popupToolStripMenuItem.Click
+    Private Sub popupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles popupToolStripMenuItem.Click, AllTabsToolStripMenuItem.Click
         notes.Show()
     End Sub
 
-    Private Sub SourceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SourceToolStripMenuItem.Click
+    Private Sub SourceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SourceToolStripMenuItem.Click, Tab1ToolStripMenuItem.Click
         Browser.DocumentText.ToString()
         ' This copies the current document, including the generated start page, into the source
         ' viewer. Later navigation does not update the viewer.
@@ -234,7 +234,34 @@ Partial Public Class webbrowser
         html.Show()
     End Sub
 
-    Private Sub InfoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem1.Click
+    Private Sub Tab2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tab2ToolStripMenuItem.Click, Tab3ToolStripMenuItem.Click
+        ' Tab 2 shows the source of PrimaryBrowser, Tab 3 that of SecondaryBrowser.
+        Dim tab As System.Windows.Forms.WebBrowser = PrimaryBrowser
+        If sender Is Tab3ToolStripMenuItem Then tab = SecondaryBrowser
+        html.text_s.Text = tab.DocumentText()
+        html.text_name_s.Text = tab.DocumentTitle()
+        html.Text = "Html Source: " + tab.DocumentTitle()
+        html.Show()
+    End Sub
+
+    Private Sub FirstTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstTabToolStripMenuItem.Click, SecondTabToolStripMenuItem.Click, ThirdTabToolStripMenuItem.Click
+        notes.tab_0.SelectedIndex = Array.IndexOf(New Object() {FirstTabToolStripMenuItem, SecondTabToolStripMenuItem, ThirdTabToolStripMenuItem}, sender)
+        notes.Show()
+    End Sub
+
+    Private Sub NoAbToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoAbToolStripMenuItem.Click
+        notes.Hide()
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ExitToolStripMenuItem2.Click
+        Me.Close()
+    End Sub
+
+    Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem.Click
+        MsgBox("To browse, type an address in the Address box and press GO.", MsgBoxStyle.Information, "Help: Information")
+    End Sub
+
+    Private Sub InfoToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem1.Click, InfoToolStripMenuItem.Click
         Info.Show()
     End Sub
 
@@ -264,7 +291,7 @@ Partial Public Class webbrowser
         Me.Text = "MitaTec: " + sTitle.ToString
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click, NetworkSettingsToolStripMenuItem.Click
         networksettings.Show()
     End Sub
 
@@ -300,7 +327,7 @@ Partial Public Class webbrowser
         End If
     End Sub
 
-    Private Sub lv1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LastViewedOneMenuItem2.Click
+    Private Sub lv1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LastViewedOneMenuItem2.Click, LastViewedToolStripMenuItem.Click
         Browser.Navigate(LastViewedOneMenuItem2.Text.Remove(0, 3))
 
         Navbar.Text = LastViewedOneMenuItem2.Text.Remove(0, 3)

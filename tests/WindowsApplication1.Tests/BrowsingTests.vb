@@ -64,3 +64,55 @@ Public Class BrowsingTests
         End Using
     End Sub
 End Class
+
+Public Class NavigationTests
+
+    <Fact>
+    Public Sub BackForwardRefreshStopAndGoActOnTheLoadedPages()
+        Using browser As webbrowser = StartBrowser()
+            Visit(browser, Site.Address & "a.html", "Page A")
+            Visit(browser, Site.Address & "b.html", "Page B")
+            browser.BackToolStripMenuItem.PerformClick()
+            WaitFor(Function() browser.Text = "MitaTec: Page A", "Back")
+            browser.btn_goforward.PerformClick()
+            WaitFor(Function() browser.Text = "MitaTec: Page B", "the Forward button")
+            browser.BackToolStripMenuItem.PerformClick()
+            WaitFor(Function() browser.Text = "MitaTec: Page A", "Back")
+            browser.ForwardToolStripMenuItem.PerformClick()
+            WaitFor(Function() browser.Text = "MitaTec: Page B", "View, Forward")
+
+            Dim hits As Integer = Site.Hits("b.html")
+            browser.btn_refreshpage.PerformClick()
+            WaitFor(Function() Site.Hits("b.html") = hits + 1, "the Refresh button")
+            browser.RefreshToolStripMenuItem.PerformClick()
+            WaitFor(Function() Site.Hits("b.html") = hits + 2, "View, Refresh")
+
+            hits = Site.Hits("a.html")
+            For Each stopItem As ToolStripItem In {browser.btn_stoppage, browser.StopToolStripMenuItem}
+                browser.Navbar.Text = Site.Address & "a.html"
+                browser.GoToolStripMenuItem.PerformClick()
+                stopItem.PerformClick()
+                Dim settled As Date = Date.Now.AddSeconds(1)
+                WaitFor(Function() Date.Now > settled, "a second")
+                Assert.Equal(hits, Site.Hits("a.html"))
+                Assert.Contains("Text of b.html", Page(browser).DocumentText)
+            Next
+            browser.GoToolStripMenuItem.PerformClick()
+            WaitFor(Function() browser.Text = "MitaTec: Page A", "View, Go")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ViewSourceTab2ShowsTheSecondBrowsersPage()
+        Using browser As webbrowser = StartBrowser()
+            Dim second As System.Windows.Forms.WebBrowser = CType(browser.Controls("PrimaryBrowser"), System.Windows.Forms.WebBrowser)
+            second.Navigate(Site.Address & "b.html")
+            WaitFor(Function() second.DocumentText.Contains("Text of b.html"), "the second browser's page")
+            browser.Tab2ToolStripMenuItem.PerformClick()
+            Dim source As html = OpenForm(Of html)()
+            Assert.Equal(second.DocumentText, source.text_s.Text)
+            Assert.Equal("Html Source: Page B", source.Text)
+            source.Close()
+        End Using
+    End Sub
+End Class

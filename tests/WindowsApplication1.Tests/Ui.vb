@@ -37,6 +37,11 @@ Friend Module Ui
         WaitFor(Function() browser.Text = "MitaTec: " & title, title)
     End Sub
 
+    ''' <summary>A path in the temporary folder where no file is yet.</summary>
+    Function NewFile() As String
+        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".txt")
+    End Function
+
     Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function
@@ -62,7 +67,7 @@ Friend Module Ui
                         If fileName Is Nothing Then
                             PressButton(shown, "Cancel")
                         Else
-                            Controls(shown).OfType(Of ComboBox)().First().Text = fileName
+                            Controls(shown).OfType(Of ComboBox)().First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                             PressButton(shown, "Save", "Open")
                         End If
                     Else
