@@ -223,22 +223,16 @@ Partial Public Class webbrowser
         notes.Show()
     End Sub
 
-    Private Sub SourceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SourceToolStripMenuItem.Click, Tab1ToolStripMenuItem.Click
-        Browser.DocumentText.ToString()
+    Private Sub SourceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SourceToolStripMenuItem.Click, Tab1ToolStripMenuItem.Click, Tab2ToolStripMenuItem.Click, Tab3ToolStripMenuItem.Click
+        ' Tab 2 shows the source of PrimaryBrowser, Tab 3 that of SecondaryBrowser, the others that of Browser.
+        Dim tab As System.Windows.Forms.WebBrowser = Browser
+        If sender Is Tab2ToolStripMenuItem Then tab = PrimaryBrowser
+        If sender Is Tab3ToolStripMenuItem Then tab = SecondaryBrowser
+        tab.DocumentText.ToString()
         ' This copies the current document, including the generated start page, into the source
         ' viewer. Later navigation does not update the viewer.
-        html.text_s.Text = Browser.DocumentText()
-        Browser.DocumentTitle.ToString()
-        html.text_name_s.Text = Browser.DocumentTitle()
-        html.Text = "Html Source: " + Browser.DocumentTitle()
-        html.Show()
-    End Sub
-
-    Private Sub Tab2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tab2ToolStripMenuItem.Click, Tab3ToolStripMenuItem.Click
-        ' Tab 2 shows the source of PrimaryBrowser, Tab 3 that of SecondaryBrowser.
-        Dim tab As System.Windows.Forms.WebBrowser = PrimaryBrowser
-        If sender Is Tab3ToolStripMenuItem Then tab = SecondaryBrowser
         html.text_s.Text = tab.DocumentText()
+        tab.DocumentTitle.ToString()
         html.text_name_s.Text = tab.DocumentTitle()
         html.Text = "Html Source: " + tab.DocumentTitle()
         html.Show()
