@@ -150,8 +150,8 @@ Partial Class notes
         '
         'tab_3
         '
-        Me.tab_3.Controls.Add(Me.Panel3)
         Me.tab_3.Controls.Add(Me.text_3)
+        Me.tab_3.Controls.Add(Me.Panel3)
         Me.tab_3.Location = New System.Drawing.Point(4, 22)
         Me.tab_3.Name = "tab_3"
         Me.tab_3.Padding = New System.Windows.Forms.Padding(3)

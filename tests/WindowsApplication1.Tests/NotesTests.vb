@@ -21,6 +21,7 @@ Public Class NotesTests
             Assert.True(window.Visible)
             browser.ThirdTabToolStripMenuItem.PerformClick()
             Assert.Same(window.tab_3, window.tab_0.SelectedTab)
+            Assert.True(window.text_3.Bottom <= window.Panel3.Top, "the third page's text ends above its buttons")
             browser.FirstTabToolStripMenuItem.PerformClick()
             Assert.Same(window.tab_1, window.tab_0.SelectedTab)
             browser.NoAbToolStripMenuItem.PerformClick()
