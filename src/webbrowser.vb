@@ -31,7 +31,7 @@ Partial Public Class webbrowser
         Browser.AllowWebBrowserDrop = True
         Dim start As String = "http://"
         Dim word As String = Navbar.Text
-        If Not (word.StartsWith(start)) Then
+        If Not Uri.TryCreate(word, UriKind.Absolute, Nothing) Then
             Navbar.Text = start & word
 
             If Navbar.Text = start Then
@@ -197,7 +197,7 @@ Partial Public Class webbrowser
 
         Dim start As String = "http://"
         Dim word As String = Navbar.Text
-        If Not (word.StartsWith(start)) Then
+        If Not Uri.TryCreate(word, UriKind.Absolute, Nothing) Then
             Navbar.Text = start & word
         Else
         End If
@@ -300,7 +300,7 @@ Partial Public Class webbrowser
 
     Private Sub web_Navigating(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles Browser.Navigating
         StatusLabel.Text = "Status: " + Browser.StatusText.ToString()
-        Navbar.Text = Browser.Url.OriginalString.ToString()
+        Navbar.Text = e.Url.OriginalString.ToString()
     End Sub
 
     ''' <summary>

@@ -60,7 +60,6 @@ namespace Mono.WebKit
         void Start(int ticket, string url, string text, bool record)
         {
             if (ticket != loading) return;
-            page.Url = url;
             StatusChanged?.Invoke(this, new StatusChangedEventArgs("Opening " + url, 0));
             var started = new LoadStartedEventArgs(url, "");
             LoadStarted?.Invoke(this, started);
@@ -79,6 +78,7 @@ namespace Mono.WebKit
         void Finish(int ticket, string url, string text, bool record)
         {
             if (ticket != loading) return;
+            page.Url = url;
             page.Html = text;
             view.Text = Regex.Replace(WebUtility.HtmlDecode(Regex.Replace(text, "<[^>]*>", "\n")), @"\s*\n\s*", "\r\n").Trim();
             if (record)

@@ -14,7 +14,10 @@ Public Class BrowsingTests
     <Fact>
     Public Sub GoLoadsAnAddressTypedWithoutHttp()
         Using browser As webbrowser = StartBrowser()
+            Dim whileLoading As String = Nothing
+            AddHandler Page(browser).Navigating, Sub() whileLoading = browser.Navbar.Text
             Visit(browser, Site.Address & "a.html", "Page A")
+            Assert.Equal("http://" & Site.Address & "a.html", whileLoading)
             Assert.Equal("http://" & Site.Address & "a.html", browser.Navbar.Text)
             Assert.Contains("Text of a.html", Page(browser).DocumentText)
             Assert.Equal("Status: Done", browser.StatusLabel.Text)
@@ -46,6 +49,7 @@ Public Class BrowsingTests
         Using browser As webbrowser = StartBrowser()
             Visit(browser, Site.Address & "a.html", "Page A")
             Visit(browser, "about:blank", "Example Software")
+            Assert.Equal("1: about:blank", browser.LastViewedOneMenuItem2.Text)
             Assert.Contains("<legend>System Information</legend>", Page(browser).DocumentText)
         End Using
     End Sub
