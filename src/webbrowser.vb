@@ -149,42 +149,39 @@ Partial Public Class webbrowser
         saveFile.Filter = "Plain Text Files (*.txt)|*.txt|All files (*.*)|*.*"
         saveFile.CheckPathExists = True
         saveFile.Title = "Save"
-        ' The dialog result is not checked. After Cancel, FileName is empty, CreateText throws,
-        ' and the empty Catch means no file is written.
-        saveFile.ShowDialog(Me)
+        If saveFile.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
 
         Try
             ' CreateText overwrites an existing file of the same name.
-            Dim Writeto As StreamWriter = File.CreateText(saveFile.FileName)
-            Writeto.Write(ToolStripTextBox1.Text)
-            Writeto.Flush()
-            Writeto.Close()
+            Using Writeto As StreamWriter = File.CreateText(saveFile.FileName)
+                Writeto.Write(ToolStripTextBox1.Text)
+                Writeto.Flush()
+            End Using
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save: Error")
         End Try
     End Sub
 
     Private Sub LoadToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadToolStripMenuItem1.Click
         Dim openFile As New OpenFileDialog()
         openFile.Filter = "Plain Text Files (*.txt)|*.txt|All files (*.*)|*.*"
-        ' CheckFileExists keeps the dialog from accepting a name that does not exist. Cancel is
-        ' still possible, and the Try below handles that case.
+        ' CheckFileExists keeps the dialog from accepting a name that does not exist.
         openFile.CheckFileExists = True
         openFile.Title = "Open"
-        openFile.ShowDialog(Me)
+        If openFile.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
 
         Try
-            ' This opens and immediately closes the chosen file, so a cancelled dialog or an
-            ' unreadable file throws here. The Catch then leaves the notes box unchanged.
+            ' This opens and immediately closes the chosen file, so an unreadable file throws
+            ' here. The Catch then leaves the notes box unchanged.
             openFile.OpenFile().Close()
 
-            Dim Importfrom As StreamReader = File.OpenText(openFile.FileName)
-            ToolStripTextBox1.Text = Importfrom.ReadToEnd
-            Importfrom.Close()
+            Using Importfrom As StreamReader = File.OpenText(openFile.FileName)
+                ToolStripTextBox1.Text = Importfrom.ReadToEnd
+            End Using
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Open: Error")
         End Try
     End Sub
 

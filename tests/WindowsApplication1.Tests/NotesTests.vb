@@ -10,6 +10,7 @@ Public Class NotesTests
             browser.ToolStripTextBox1.Text = ""
             Answer(AddressOf browser.LoadToolStripMenuItem1.PerformClick, file)
             Assert.Equal("call back at noon", browser.ToolStripTextBox1.Text)
+            WithLocked(file, Sub() Assert.Contains("Save: Error", Answer(AddressOf browser.SaveToolStripMenuItem1.PerformClick, file)))
         End Using
     End Sub
 
@@ -46,6 +47,17 @@ Public Class NotesTests
             window.text_2.Text = "kept"
             Answer(AddressOf window.btn_load_2.PerformClick)
             Assert.Equal("kept", window.text_2.Text)
+            Dim locked As String = NewFile()
+            WithLocked(locked,
+                Sub()
+                    For Each page As Integer In {1, 2, 3}
+                        window.tab_0.SelectedIndex = page - 1
+                        Dim pathBox As Control = window.Controls.Find("text_name_" & page, True)(0)
+                        Dim before As String = pathBox.Text
+                        Assert.Contains("Save: Error", Answer(AddressOf CType(window.Controls.Find("btn_save_" & page, True)(0), Button).PerformClick, locked))
+                        Assert.Equal(before, pathBox.Text)
+                    Next
+                End Sub)
             window.Close()
         End Using
     End Sub
@@ -62,6 +74,17 @@ Public Class NotesTests
             Answer(AddressOf source.btn_load_s.PerformClick, file)
             Assert.Equal("<p>edited</p>", source.text_s.Text)
             Assert.Equal(file, source.text_name_s.Text)
+            Answer(AddressOf source.btn_save_s.PerformClick)
+            Answer(AddressOf source.btn_load_s.PerformClick)
+            Assert.Equal(file, source.text_name_s.Text)
+            Dim locked As String = NewFile()
+            WithLocked(locked,
+                Sub()
+                    Assert.Contains("Save: Error", Answer(AddressOf source.btn_save_s.PerformClick, locked))
+                    Assert.Contains("Open: Error", Answer(AddressOf source.btn_load_s.PerformClick, locked))
+                End Sub)
+            Assert.Equal(file, source.text_name_s.Text)
+            Assert.Equal("<p>edited</p>", source.text_s.Text)
             source.Close()
         End Using
     End Sub

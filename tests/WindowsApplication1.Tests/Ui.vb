@@ -47,44 +47,52 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Runs a click that opens a modal window and answers the first one that appears: a message
-    ''' box is read and closed with OK (its caption and text are returned, one line each); an
-    ''' Open or Save dialog gets fileName typed and accepted, or is cancelled when fileName is Nothing.
+    ''' Runs a click and answers each modal window that it opens: a message box is read and closed
+    ''' with OK or Yes (its caption and text are returned, one line each, after those of the windows
+    ''' before it); an Open or Save dialog gets fileName typed and accepted, or is cancelled when
+    ''' fileName is Nothing.
     ''' </summary>
     Function Answer(ByVal click As Action, Optional ByVal fileName As String = Nothing) As String
-        Dim seen As String = Nothing
+        Dim seen As New List(Of String)
+        Dim answered As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
                 For Each shown As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     Dim kind As String = shown.GetType().FullName
-                    If kind.EndsWith("MessageBoxForm") Then
+                    If Not answered.Add(shown) Then
+                        Continue For
+                    ElseIf kind.EndsWith("MessageBoxForm") Then
                         Dim text As Object = shown.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(shown)
-                        seen = shown.Text & vbLf & CStr(text)
-                        PressButton(shown, "OK")
+                        seen.Add(shown.Text & vbLf & CStr(text))
+                        PressButton(shown, "OK", "Yes")
                     ElseIf kind.EndsWith("DialogForm") Then
-                        seen = shown.Text
+                        seen.Add(shown.Text)
                         If fileName Is Nothing Then
                             PressButton(shown, "Cancel")
                         Else
                             Controls(shown).OfType(Of ComboBox)().First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
                             PressButton(shown, "Save", "Open")
                         End If
-                    Else
-                        Continue For
                     End If
-                    timer.Stop()
-                    Exit For
                 Next
             End Sub
         timer.Start()
         click()
         timer.Dispose()
-        Return seen
+        Return String.Join(vbLf, seen)
     End Function
 
+    ''' <summary>Keeps path open, and so closed to every other use, while work runs.</summary>
+    Sub WithLocked(ByVal path As String, ByVal work As Action)
+        Using held As New IO.FileStream(path, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite, IO.FileShare.None)
+            work()
+        End Using
+    End Sub
+
     Private Sub PressButton(ByVal window As Form, ByVal ParamArray texts As String())
-        Controls(window).OfType(Of Button)().First(Function(b) texts.Contains(b.Text)).PerformClick()
+        ' Pressed after this tick ends, so that a window the press opens is answered by a later tick.
+        window.BeginInvoke(New MethodInvoker(AddressOf Controls(window).OfType(Of Button)().First(Function(b) texts.Contains(b.Text)).PerformClick))
     End Sub
 
     Private Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
