@@ -16,9 +16,9 @@ Public Class html
         Try
             ' CreateText overwrites an existing file; a failure is reported below and the name
             ' box is left as is.
-            Using fileName As StreamWriter = File.CreateText(saveFileDialog.FileName)
-                fileName.Write(Me.text_s.Text)
-                fileName.Flush()
+            Using sw As StreamWriter = File.CreateText(saveFileDialog.FileName)
+                sw.Write(Me.text_s.Text)
+                sw.Flush()
             End Using
             Me.text_name_s.Text = saveFileDialog.FileName
         Catch ex As Exception
@@ -37,8 +37,8 @@ Public Class html
         Try
             ' Opening first makes an unreadable selection throw before the text box is replaced.
             openFileDialog.OpenFile().Close()
-            Using fileName As StreamReader = File.OpenText(openFileDialog.FileName)
-                Me.text_s.Text = fileName.ReadToEnd()
+            Using sr As StreamReader = File.OpenText(openFileDialog.FileName)
+                Me.text_s.Text = sr.ReadToEnd()
             End Using
             Me.text_name_s.Text = openFileDialog.FileName
 

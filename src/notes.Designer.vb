@@ -37,7 +37,7 @@ Partial Class notes
         Me.btn_save_3 = New System.Windows.Forms.Button
         Me.btn_load_3 = New System.Windows.Forms.Button
         Me.text_3 = New System.Windows.Forms.RichTextBox
-        Me.tabe_2 = New System.Windows.Forms.TabPage
+        Me.tab_2 = New System.Windows.Forms.TabPage
         Me.text_2 = New System.Windows.Forms.RichTextBox
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.TextBox3 = New System.Windows.Forms.TextBox
@@ -54,7 +54,7 @@ Partial Class notes
         Me.tab_0 = New System.Windows.Forms.TabControl
         Me.tab_3.SuspendLayout()
         Me.Panel3.SuspendLayout()
-        Me.tabe_2.SuspendLayout()
+        Me.tab_2.SuspendLayout()
         Me.Panel2.SuspendLayout()
         Me.tab_1.SuspendLayout()
         Me.Panel1.SuspendLayout()
@@ -220,17 +220,17 @@ Partial Class notes
         Me.text_3.TabIndex = 9
         Me.text_3.Text = ""
         '
-        'tabe_2
+        'tab_2
         '
-        Me.tabe_2.Controls.Add(Me.text_2)
-        Me.tabe_2.Controls.Add(Me.Panel2)
-        Me.tabe_2.Location = New System.Drawing.Point(4, 22)
-        Me.tabe_2.Name = "tabe_2"
-        Me.tabe_2.Padding = New System.Windows.Forms.Padding(3)
-        Me.tabe_2.Size = New System.Drawing.Size(364, 310)
-        Me.tabe_2.TabIndex = 1
-        Me.tabe_2.Text = "Page 2"
-        Me.tabe_2.UseVisualStyleBackColor = True
+        Me.tab_2.Controls.Add(Me.text_2)
+        Me.tab_2.Controls.Add(Me.Panel2)
+        Me.tab_2.Location = New System.Drawing.Point(4, 22)
+        Me.tab_2.Name = "tab_2"
+        Me.tab_2.Padding = New System.Windows.Forms.Padding(3)
+        Me.tab_2.Size = New System.Drawing.Size(364, 310)
+        Me.tab_2.TabIndex = 1
+        Me.tab_2.Text = "Page 2"
+        Me.tab_2.UseVisualStyleBackColor = True
         '
         'text_2
         '
@@ -367,7 +367,7 @@ Partial Class notes
         'tab_0
         '
         Me.tab_0.Controls.Add(Me.tab_1)
-        Me.tab_0.Controls.Add(Me.tabe_2)
+        Me.tab_0.Controls.Add(Me.tab_2)
         Me.tab_0.Controls.Add(Me.tab_3)
         Me.tab_0.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tab_0.HotTrack = True
@@ -391,7 +391,7 @@ Partial Class notes
         Me.tab_3.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)
         Me.Panel3.PerformLayout()
-        Me.tabe_2.ResumeLayout(False)
+        Me.tab_2.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.Panel2.PerformLayout()
         Me.tab_1.ResumeLayout(False)
@@ -419,7 +419,7 @@ Partial Class notes
     Friend WithEvents btn_save_3 As System.Windows.Forms.Button
     Friend WithEvents btn_load_3 As System.Windows.Forms.Button
     Friend WithEvents text_3 As System.Windows.Forms.RichTextBox
-    Friend WithEvents tabe_2 As System.Windows.Forms.TabPage
+    Friend WithEvents tab_2 As System.Windows.Forms.TabPage
     Friend WithEvents text_2 As System.Windows.Forms.RichTextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox

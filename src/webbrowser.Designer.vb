@@ -76,10 +76,10 @@ Partial Public Class webbrowser
         Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator
         Me.MinimizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NormalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.MazimizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MaximizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator17 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.HelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator34 = New System.Windows.Forms.ToolStripSeparator
         Me.InfoToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator
         Me.ComputerInformationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -89,7 +89,7 @@ Partial Public Class webbrowser
         Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator23 = New System.Windows.Forms.ToolStripSeparator
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ThemesToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator35 = New System.Windows.Forms.ToolStripSeparator
         Me.MenuSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BrowserFunctionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EnableToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -105,11 +105,11 @@ Partial Public Class webbrowser
         Me.popupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NoneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator21 = New System.Windows.Forms.ToolStripSeparator
-        Me.FormatSmallMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.FormatMediumMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.FormatLargeMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NotesTab1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NotesTab2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NotesTab3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator19 = New System.Windows.Forms.ToolStripSeparator
-        Me.fmall = New System.Windows.Forms.ToolStripMenuItem
+        Me.NotesAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator22 = New System.Windows.Forms.ToolStripSeparator
         Me.LoadToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.SaveToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
@@ -127,12 +127,12 @@ Partial Public Class webbrowser
         Me.btn_st = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator11 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel
-        Me.ToolStripComboBox1 = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripTextBox2 = New System.Windows.Forms.ToolStripTextBox
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
         Me.btn_goback = New System.Windows.Forms.ToolStripDropDownButton
         Me.LastViewedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator26 = New System.Windows.Forms.ToolStripSeparator
-        Me.LastViewedOneMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.LastViewedEntry1 = New System.Windows.Forms.ToolStripMenuItem
         Me.LastViewedEntry2 = New System.Windows.Forms.ToolStripMenuItem
         Me.LastViewedEntry3 = New System.Windows.Forms.ToolStripMenuItem
         Me.btn_refreshpage = New System.Windows.Forms.ToolStripDropDownButton
@@ -172,7 +172,7 @@ Partial Public Class webbrowser
         Me.SecondTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ThirdTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator28 = New System.Windows.Forms.ToolStripSeparator
-        Me.NoAbToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NoTabToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AddressBox = New System.Windows.Forms.ToolStripTextBox
         Me.ToolStripSeparator33 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStrip1.SuspendLayout()
@@ -445,7 +445,7 @@ Partial Public Class webbrowser
         '
         'ViewToolStripMenuItem
         '
-        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator18, Me.ShowMenuToolStripMenuItem, Me.ToolStripMenuItem2, Me.ForwardToolStripMenuItem, Me.BackToolStripMenuItem, Me.RefreshToolStripMenuItem, Me.StopToolStripMenuItem, Me.GoToolStripMenuItem, Me.ToolStripSeparator9, Me.SourceToolStripMenuItem, Me.ToolStripSeparator10, Me.MinimizeToolStripMenuItem, Me.NormalToolStripMenuItem, Me.MazimizeToolStripMenuItem, Me.ToolStripSeparator17})
+        Me.ViewToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator18, Me.ShowMenuToolStripMenuItem, Me.ToolStripMenuItem2, Me.ForwardToolStripMenuItem, Me.BackToolStripMenuItem, Me.RefreshToolStripMenuItem, Me.StopToolStripMenuItem, Me.GoToolStripMenuItem, Me.ToolStripSeparator9, Me.SourceToolStripMenuItem, Me.ToolStripSeparator10, Me.MinimizeToolStripMenuItem, Me.NormalToolStripMenuItem, Me.MaximizeToolStripMenuItem, Me.ToolStripSeparator17})
         Me.ViewToolStripMenuItem.BackColor = System.Drawing.Color.Transparent
         Me.ViewToolStripMenuItem.ForeColor = System.Drawing.Color.White
         Me.ViewToolStripMenuItem.Name = "ViewToolStripMenuItem"
@@ -543,12 +543,12 @@ Partial Public Class webbrowser
         Me.NormalToolStripMenuItem.Size = New System.Drawing.Size(169, 22)
         Me.NormalToolStripMenuItem.Text = "Normal"
         '
-        'MazimizeToolStripMenuItem
+        'MaximizeToolStripMenuItem
         '
-        Me.MazimizeToolStripMenuItem.ForeColor = System.Drawing.Color.SlateGray
-        Me.MazimizeToolStripMenuItem.Name = "MazimizeToolStripMenuItem"
-        Me.MazimizeToolStripMenuItem.Size = New System.Drawing.Size(169, 22)
-        Me.MazimizeToolStripMenuItem.Text = "Maximize"
+        Me.MaximizeToolStripMenuItem.ForeColor = System.Drawing.Color.SlateGray
+        Me.MaximizeToolStripMenuItem.Name = "MaximizeToolStripMenuItem"
+        Me.MaximizeToolStripMenuItem.Size = New System.Drawing.Size(169, 22)
+        Me.MaximizeToolStripMenuItem.Text = "Maximize"
         '
         'ToolStripSeparator17
         '
@@ -557,7 +557,7 @@ Partial Public Class webbrowser
         '
         'ToolsToolStripMenuItem
         '
-        Me.ToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpToolStripMenuItem1, Me.InfoToolStripMenuItem1, Me.ToolStripSeparator8, Me.ComputerInformationToolStripMenuItem, Me.HostNameToolStripMenuItem, Me.NetInformationToolStripMenuItem, Me.ToolStripSeparator16, Me.ToolStripMenuItem5, Me.ToolStripSeparator23})
+        Me.ToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator34, Me.InfoToolStripMenuItem1, Me.ToolStripSeparator8, Me.ComputerInformationToolStripMenuItem, Me.HostNameToolStripMenuItem, Me.NetInformationToolStripMenuItem, Me.ToolStripSeparator16, Me.ToolStripMenuItem5, Me.ToolStripSeparator23})
         Me.ToolsToolStripMenuItem.BackColor = System.Drawing.Color.Transparent
         Me.ToolsToolStripMenuItem.ForeColor = System.Drawing.Color.White
         Me.ToolsToolStripMenuItem.Name = "ToolsToolStripMenuItem"
@@ -565,11 +565,11 @@ Partial Public Class webbrowser
         Me.ToolsToolStripMenuItem.Size = New System.Drawing.Size(72, 23)
         Me.ToolsToolStripMenuItem.Text = "Tools / Info"
         '
-        'HelpToolStripMenuItem1
+        'ToolStripSeparator34
         '
-        Me.HelpToolStripMenuItem1.ForeColor = System.Drawing.Color.SlateGray
-        Me.HelpToolStripMenuItem1.Name = "HelpToolStripMenuItem1"
-        Me.HelpToolStripMenuItem1.Size = New System.Drawing.Size(161, 6)
+        Me.ToolStripSeparator34.ForeColor = System.Drawing.Color.SlateGray
+        Me.ToolStripSeparator34.Name = "ToolStripSeparator34"
+        Me.ToolStripSeparator34.Size = New System.Drawing.Size(161, 6)
         '
         'InfoToolStripMenuItem1
         '
@@ -624,7 +624,7 @@ Partial Public Class webbrowser
         '
         'OptionsToolStripMenuItem
         '
-        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ThemesToolStripMenuItem, Me.MenuSettingsToolStripMenuItem, Me.ToolStripSeparator13})
+        Me.OptionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator35, Me.MenuSettingsToolStripMenuItem, Me.ToolStripSeparator13})
         Me.OptionsToolStripMenuItem.BackColor = System.Drawing.Color.Transparent
         Me.OptionsToolStripMenuItem.ForeColor = System.Drawing.Color.White
         Me.OptionsToolStripMenuItem.Name = "OptionsToolStripMenuItem"
@@ -632,11 +632,11 @@ Partial Public Class webbrowser
         Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(58, 23)
         Me.OptionsToolStripMenuItem.Text = "Settings"
         '
-        'ThemesToolStripMenuItem
+        'ToolStripSeparator35
         '
-        Me.ThemesToolStripMenuItem.ForeColor = System.Drawing.Color.SlateGray
-        Me.ThemesToolStripMenuItem.Name = "ThemesToolStripMenuItem"
-        Me.ThemesToolStripMenuItem.Size = New System.Drawing.Size(139, 6)
+        Me.ToolStripSeparator35.ForeColor = System.Drawing.Color.SlateGray
+        Me.ToolStripSeparator35.Name = "ToolStripSeparator35"
+        Me.ToolStripSeparator35.Size = New System.Drawing.Size(139, 6)
         '
         'MenuSettingsToolStripMenuItem
         '
@@ -732,7 +732,7 @@ Partial Public Class webbrowser
         '
         'popupToolStripMenuItem
         '
-        Me.popupToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NoneToolStripMenuItem, Me.ToolStripSeparator21, Me.FormatSmallMenuItem, Me.FormatMediumMenuItem, Me.FormatLargeMenuItem, Me.ToolStripSeparator19, Me.fmall, Me.ToolStripSeparator22})
+        Me.popupToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NoneToolStripMenuItem, Me.ToolStripSeparator21, Me.NotesTab1ToolStripMenuItem, Me.NotesTab2ToolStripMenuItem, Me.NotesTab3ToolStripMenuItem, Me.ToolStripSeparator19, Me.NotesAllToolStripMenuItem, Me.ToolStripSeparator22})
         Me.popupToolStripMenuItem.ForeColor = System.Drawing.Color.SlateGray
         Me.popupToolStripMenuItem.Name = "popupToolStripMenuItem"
         Me.popupToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F), System.Windows.Forms.Keys)
@@ -750,34 +750,34 @@ Partial Public Class webbrowser
         Me.ToolStripSeparator21.Name = "ToolStripSeparator21"
         Me.ToolStripSeparator21.Size = New System.Drawing.Size(98, 6)
         '
-        'FormatSmallMenuItem
+        'NotesTab1ToolStripMenuItem
         '
-        Me.FormatSmallMenuItem.Name = "FormatSmallMenuItem"
-        Me.FormatSmallMenuItem.Size = New System.Drawing.Size(101, 22)
-        Me.FormatSmallMenuItem.Text = "Tab 1"
+        Me.NotesTab1ToolStripMenuItem.Name = "NotesTab1ToolStripMenuItem"
+        Me.NotesTab1ToolStripMenuItem.Size = New System.Drawing.Size(101, 22)
+        Me.NotesTab1ToolStripMenuItem.Text = "Tab 1"
         '
-        'FormatMediumMenuItem
+        'NotesTab2ToolStripMenuItem
         '
-        Me.FormatMediumMenuItem.Name = "FormatMediumMenuItem"
-        Me.FormatMediumMenuItem.Size = New System.Drawing.Size(101, 22)
-        Me.FormatMediumMenuItem.Text = "Tab 2"
+        Me.NotesTab2ToolStripMenuItem.Name = "NotesTab2ToolStripMenuItem"
+        Me.NotesTab2ToolStripMenuItem.Size = New System.Drawing.Size(101, 22)
+        Me.NotesTab2ToolStripMenuItem.Text = "Tab 2"
         '
-        'FormatLargeMenuItem
+        'NotesTab3ToolStripMenuItem
         '
-        Me.FormatLargeMenuItem.Name = "FormatLargeMenuItem"
-        Me.FormatLargeMenuItem.Size = New System.Drawing.Size(101, 22)
-        Me.FormatLargeMenuItem.Text = "Tab 3"
+        Me.NotesTab3ToolStripMenuItem.Name = "NotesTab3ToolStripMenuItem"
+        Me.NotesTab3ToolStripMenuItem.Size = New System.Drawing.Size(101, 22)
+        Me.NotesTab3ToolStripMenuItem.Text = "Tab 3"
         '
         'ToolStripSeparator19
         '
         Me.ToolStripSeparator19.Name = "ToolStripSeparator19"
         Me.ToolStripSeparator19.Size = New System.Drawing.Size(98, 6)
         '
-        'fmall
+        'NotesAllToolStripMenuItem
         '
-        Me.fmall.Name = "fmall"
-        Me.fmall.Size = New System.Drawing.Size(101, 22)
-        Me.fmall.Text = "All"
+        Me.NotesAllToolStripMenuItem.Name = "NotesAllToolStripMenuItem"
+        Me.NotesAllToolStripMenuItem.Size = New System.Drawing.Size(101, 22)
+        Me.NotesAllToolStripMenuItem.Text = "All"
         '
         'ToolStripSeparator22
         '
@@ -922,20 +922,20 @@ Partial Public Class webbrowser
         Me.ToolStripLabel1.Size = New System.Drawing.Size(52, 22)
         Me.ToolStripLabel1.Text = "Address:"
         '
-        'ToolStripComboBox1
+        'ToolStripTextBox2
         '
-        Me.ToolStripComboBox1.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
-        Me.ToolStripComboBox1.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.AllUrl
-        Me.ToolStripComboBox1.AutoToolTip = True
-        Me.ToolStripComboBox1.BackColor = System.Drawing.Color.White
-        Me.ToolStripComboBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.ToolStripComboBox1.CharacterCasing = System.Windows.Forms.CharacterCasing.Lower
-        Me.ToolStripComboBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolStripComboBox1.ForeColor = System.Drawing.Color.SlateGray
-        Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
-        Me.ToolStripComboBox1.Size = New System.Drawing.Size(250, 25)
-        Me.ToolStripComboBox1.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.ToolStripComboBox1.ToolTipText = "Enter your destination of travel."
+        Me.ToolStripTextBox2.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
+        Me.ToolStripTextBox2.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.AllUrl
+        Me.ToolStripTextBox2.AutoToolTip = True
+        Me.ToolStripTextBox2.BackColor = System.Drawing.Color.White
+        Me.ToolStripTextBox2.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.ToolStripTextBox2.CharacterCasing = System.Windows.Forms.CharacterCasing.Lower
+        Me.ToolStripTextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStripTextBox2.ForeColor = System.Drawing.Color.SlateGray
+        Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
+        Me.ToolStripTextBox2.Size = New System.Drawing.Size(250, 25)
+        Me.ToolStripTextBox2.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.ToolStripTextBox2.ToolTipText = "Enter your destination of travel."
         '
         'ToolStrip1
         '
@@ -956,7 +956,7 @@ Partial Public Class webbrowser
         'btn_goback
         '
         Me.btn_goback.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.btn_goback.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LastViewedToolStripMenuItem, Me.ToolStripSeparator26, Me.LastViewedOneMenuItem2, Me.LastViewedEntry2, Me.LastViewedEntry3})
+        Me.btn_goback.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LastViewedToolStripMenuItem, Me.ToolStripSeparator26, Me.LastViewedEntry1, Me.LastViewedEntry2, Me.LastViewedEntry3})
         Me.btn_goback.Image = Global.WindowsApplication1.My.Resources.Resources.backoff
         Me.btn_goback.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.btn_goback.Name = "btn_goback"
@@ -975,11 +975,11 @@ Partial Public Class webbrowser
         Me.ToolStripSeparator26.Name = "ToolStripSeparator26"
         Me.ToolStripSeparator26.Size = New System.Drawing.Size(128, 6)
         '
-        'LastViewedOneMenuItem2
+        'LastViewedEntry1
         '
-        Me.LastViewedOneMenuItem2.Name = "LastViewedOneMenuItem2"
-        Me.LastViewedOneMenuItem2.Size = New System.Drawing.Size(131, 22)
-        Me.LastViewedOneMenuItem2.Text = "1: N/A"
+        Me.LastViewedEntry1.Name = "LastViewedEntry1"
+        Me.LastViewedEntry1.Size = New System.Drawing.Size(131, 22)
+        Me.LastViewedEntry1.Text = "1: N/A"
         '
         'LastViewedEntry2
         '
@@ -1203,7 +1203,7 @@ Partial Public Class webbrowser
         '
         'FullModeToolStripMenuItem
         '
-        Me.FullModeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AllTabsToolStripMenuItem, Me.ToolStripSeparator27, Me.FirstTabToolStripMenuItem, Me.SecondTabToolStripMenuItem, Me.ThirdTabToolStripMenuItem, Me.ToolStripSeparator28, Me.NoAbToolStripMenuItem})
+        Me.FullModeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AllTabsToolStripMenuItem, Me.ToolStripSeparator27, Me.FirstTabToolStripMenuItem, Me.SecondTabToolStripMenuItem, Me.ThirdTabToolStripMenuItem, Me.ToolStripSeparator28, Me.NoTabToolStripMenuItem})
         Me.FullModeToolStripMenuItem.Name = "FullModeToolStripMenuItem"
         Me.FullModeToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
         Me.FullModeToolStripMenuItem.Text = "Full Mode"
@@ -1242,11 +1242,11 @@ Partial Public Class webbrowser
         Me.ToolStripSeparator28.Name = "ToolStripSeparator28"
         Me.ToolStripSeparator28.Size = New System.Drawing.Size(108, 6)
         '
-        'NoAbToolStripMenuItem
+        'NoTabToolStripMenuItem
         '
-        Me.NoAbToolStripMenuItem.Name = "NoAbToolStripMenuItem"
-        Me.NoAbToolStripMenuItem.Size = New System.Drawing.Size(111, 22)
-        Me.NoAbToolStripMenuItem.Text = "None"
+        Me.NoTabToolStripMenuItem.Name = "NoTabToolStripMenuItem"
+        Me.NoTabToolStripMenuItem.Size = New System.Drawing.Size(111, 22)
+        Me.NoTabToolStripMenuItem.Text = "None"
         '
         'AddressBox
         '
@@ -1323,7 +1323,7 @@ Partial Public Class webbrowser
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MazimizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaximizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NormalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MinimizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
@@ -1366,7 +1366,7 @@ Partial Public Class webbrowser
     Friend WithEvents btn_st As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
-    Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox2 As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -1374,17 +1374,17 @@ Partial Public Class webbrowser
     Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents HelpToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator34 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ThemesToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator35 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents FormatSmallMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FormatMediumMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FormatLargeMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotesTab1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotesTab2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotesTab3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents fmall As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NotesAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
@@ -1404,7 +1404,7 @@ Partial Public Class webbrowser
     Friend WithEvents StatusLabel As System.Windows.Forms.ToolStripLabel
     Friend WithEvents LastViewedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents LastViewedOneMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LastViewedEntry1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LastViewedEntry2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LastViewedEntry3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BottomToolStripPanel As System.Windows.Forms.ToolStripPanel
@@ -1421,7 +1421,7 @@ Partial Public Class webbrowser
     Friend WithEvents FirstTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SecondTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ThirdTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents NoAbToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NoTabToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem

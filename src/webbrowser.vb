@@ -42,7 +42,7 @@ Partial Public Class webbrowser
         StatusLabel.Text = "Status: " + Browser.StatusText.ToString()
         ' This must run before the next line, because it records the address as typed (with the
         ' prefix added) before the box is overwritten with the loaded URL.
-        LastViewedOneMenuItem2.Text = "1: " + Navbar.Text
+        LastViewedEntry1.Text = "1: " + Navbar.Text
         ' After the start page is loaded from DocumentText, Url is about:blank, so the box shows
         ' "about:blank". btn_go_Click relies on that text to rebuild the start page.
         Navbar.Text = Browser.Url.ToString
@@ -52,7 +52,7 @@ Partial Public Class webbrowser
         notes.Show()
     End Sub
 
-    Private Sub MazimizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MazimizeToolStripMenuItem.Click
+    Private Sub MaximizeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaximizeToolStripMenuItem.Click
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
@@ -240,7 +240,7 @@ Partial Public Class webbrowser
         notes.Show()
     End Sub
 
-    Private Sub NoAbToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoAbToolStripMenuItem.Click
+    Private Sub NoTabToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoTabToolStripMenuItem.Click
         notes.Hide()
     End Sub
 
@@ -267,7 +267,7 @@ Partial Public Class webbrowser
         Else
             Browser.Navigate(Navbar.Text.ToString())
         End If
-        Dim lv1tR As String = LastViewedOneMenuItem2.Text.Remove(0, 3).ToString()
+        Dim lv1tR As String = LastViewedEntry1.Text.Remove(0, 3).ToString()
 
         Dim lv2tR As String = LastViewedEntry2.Text.Remove(0, 3).ToString()
 
@@ -318,9 +318,9 @@ Partial Public Class webbrowser
         End If
     End Sub
 
-    Private Sub lv1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LastViewedOneMenuItem2.Click, LastViewedToolStripMenuItem.Click
-        Browser.Navigate(LastViewedOneMenuItem2.Text.Remove(0, 3))
+    Private Sub LastViewedEntry1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LastViewedEntry1.Click, LastViewedToolStripMenuItem.Click
+        Browser.Navigate(LastViewedEntry1.Text.Remove(0, 3))
 
-        Navbar.Text = LastViewedOneMenuItem2.Text.Remove(0, 3)
+        Navbar.Text = LastViewedEntry1.Text.Remove(0, 3)
     End Sub
 End Class

@@ -29,16 +29,16 @@ Public Class BrowsingTests
     <Fact>
     Public Sub LastViewedShiftsOnEachGoAndOpensEntryOne()
         Using browser As webbrowser = StartBrowser()
-            Dim start As String = browser.LastViewedOneMenuItem2.Text.Remove(0, 3)
+            Dim start As String = browser.LastViewedEntry1.Text.Remove(0, 3)
             Visit(browser, Site.Address & "a.html", "Page A")
             Visit(browser, Site.Address & "b.html", "Page B")
-            Assert.Equal("1: http://" & Site.Address & "b.html", browser.LastViewedOneMenuItem2.Text)
+            Assert.Equal("1: http://" & Site.Address & "b.html", browser.LastViewedEntry1.Text)
             Assert.Equal("2: http://" & Site.Address & "a.html", browser.LastViewedEntry2.Text)
             Assert.Equal("3: " & start, browser.LastViewedEntry3.Text)
 
             Dim hits As Integer = Site.Hits("b.html")
             browser.Navbar.Text = "elsewhere"
-            browser.LastViewedOneMenuItem2.PerformClick()
+            browser.LastViewedEntry1.PerformClick()
             Assert.Equal("http://" & Site.Address & "b.html", browser.Navbar.Text)
             WaitFor(Function() Site.Hits("b.html") = hits + 1, "entry 1 to load")
         End Using
@@ -49,7 +49,7 @@ Public Class BrowsingTests
         Using browser As webbrowser = StartBrowser()
             Visit(browser, Site.Address & "a.html", "Page A")
             Visit(browser, "about:blank", "Example Software")
-            Assert.Equal("1: about:blank", browser.LastViewedOneMenuItem2.Text)
+            Assert.Equal("1: about:blank", browser.LastViewedEntry1.Text)
             Assert.Contains("<legend>System Information</legend>", Page(browser).DocumentText)
         End Using
     End Sub

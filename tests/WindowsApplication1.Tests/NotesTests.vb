@@ -25,7 +25,7 @@ Public Class NotesTests
             Assert.True(window.text_3.Bottom <= window.Panel3.Top, "the third page's text ends above its buttons")
             browser.FirstTabToolStripMenuItem.PerformClick()
             Assert.Same(window.tab_1, window.tab_0.SelectedTab)
-            browser.NoAbToolStripMenuItem.PerformClick()
+            browser.NoTabToolStripMenuItem.PerformClick()
             Assert.False(window.Visible)
             window.Close()
         End Using

@@ -47,7 +47,7 @@ Public Class WindowTests
         ' Not shown yet, the window keeps the state it is given; once shown, Mono reads it back from
         ' the window manager, which under Xvfb does not tell.
         Using browser As New webbrowser()
-            browser.MazimizeToolStripMenuItem.PerformClick()
+            browser.MaximizeToolStripMenuItem.PerformClick()
             Assert.Equal(FormWindowState.Maximized, browser.WindowState)
             browser.MinimizeToolStripMenuItem.PerformClick()
             Assert.Equal(FormWindowState.Minimized, browser.WindowState)
