@@ -22,11 +22,11 @@ Partial Public Class webbrowser
         If Browser.DocumentText.Equals("") Then
             ' The network, system and host values are read each time the page is built, so they
             ' reflect the moment of rendering.
-            Browser.DocumentText = ("<HTML><HEAD><TITLE>Example Software</TITLE></HEAD><BODY><font color = ""#336699""<!-- Begin Middle --!><fontcolor=""336699""><!-- Begin Network Infomation --!><form method=""post""><fieldset><legend>Network Information</legend><table><tr><td><b>Connected:</b></td><td>" & My.Computer.Network.IsAvailable.ToString & "</td></tr><tr><td><b>Ip Address:</b></td><td>" & GetIPAddress() & "</td></tr><tr><td><b>Host Name:</b></td><td>" & System.Net.Dns.GetHostName & "</td></tr></table></fieldset></form><!-- End Network Information --!><!-- Begin System Infomation --!><form method=""post""><fieldset><legend>System Information</legend><table><tr><td><b>Operating System</b></td><td>" & My.Computer.Info.OSVersion.ToString & "</td></tr><tr><td><b>OS Version:</font></b></td><td>" & My.Computer.Info.OSPlatform.ToString & "</td></tr><tr><td><b>File System:</b></td><td>" & My.Computer.Info.OSFullName.ToString & "</td></tr><tr><td><b>System Name:</b></td><td>" & My.Computer.Name.ToString & "</td></tr></table></fieldset></form><!-- End System Information --!><!-- Begin Product Infomation --!><form method=""post""><fieldset><legend>Product Information</legend><table><tr><td><b>Application:</b></td><td>MitaTec (Example Software Browser)</td></tr><tr><td><b>Version:</b></td><td>2.02.08</td></tr><tr><td><b>Company:</b></td><td>Example Software</td></tr><tr><td><b>Programmer(s):</b></td><td>Jane Doe</td></tr></table></fieldset></form><!-- End Product Information --!><!-- End Middle --!></font></BODY></HTML>")
+            Browser.DocumentText = ("<HTML><HEAD><TITLE>Example Software</TITLE></HEAD><BODY><font color = ""#336699""<!-- Begin Middle --!><fontcolor=""336699""><!-- Begin Network Infomation --!><form method=""post""><fieldset><legend>Network Information</legend><table><tr><td><b>Connected:</b></td><td>" & My.Computer.Network.IsAvailable.ToString & "</td></tr><tr><td><b>Ip Address:</b></td><td>" & GetIPAddress() & "</td></tr><tr><td><b>Host Name:</b></td><td>" & System.Net.Dns.GetHostName & "</td></tr></table></fieldset></form><!-- End Network Information --!><!-- Begin System Infomation --!><form method=""post""><fieldset><legend>System Information</legend><table><tr><td><b>Operating System</b></td><td>" & My.Computer.Info.OSVersion & "</td></tr><tr><td><b>OS Version:</font></b></td><td>" & My.Computer.Info.OSPlatform & "</td></tr><tr><td><b>File System:</b></td><td>" & My.Computer.Info.OSFullName & "</td></tr><tr><td><b>System Name:</b></td><td>" & My.Computer.Name & "</td></tr></table></fieldset></form><!-- End System Information --!><!-- Begin Product Infomation --!><form method=""post""><fieldset><legend>Product Information</legend><table><tr><td><b>Application:</b></td><td>MitaTec (Example Software Browser)</td></tr><tr><td><b>Version:</b></td><td>2.02.08</td></tr><tr><td><b>Company:</b></td><td>Example Software</td></tr><tr><td><b>Programmer(s):</b></td><td>Jane Doe</td></tr></table></fieldset></form><!-- End Product Information --!><!-- End Middle --!></font></BODY></HTML>")
         Else
         End If
         Dim sTitle As String = Browser.DocumentTitle
-        Me.Text = "MitaTec: " + sTitle.ToString
+        Me.Text = "MitaTec: " + sTitle
         Browser.AllowNavigation = True
         Browser.AllowWebBrowserDrop = True
         Dim start As String = "http://"
@@ -39,7 +39,7 @@ Partial Public Class webbrowser
             End If
         Else
         End If
-        StatusLabel.Text = "Status: " + Browser.StatusText.ToString()
+        StatusLabel.Text = "Status: " + Browser.StatusText
         ' This must run before the next line, because it records the address as typed (with the
         ' prefix added) before the box is overwritten with the loaded URL.
         LastViewedEntry1.Text = "1: " + Navbar.Text
@@ -103,10 +103,10 @@ Partial Public Class webbrowser
 
     Private Sub ComputerInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComputerInformationToolStripMenuItem.Click, OtherToolStripMenuItem.Click
         'Computer Information
-        Dim OS As String = My.Computer.Info.OSVersion.ToString
-        Dim OSP As String = My.Computer.Info.OSPlatform.ToString
-        Dim NetName As String = My.Computer.Info.OSFullName.ToString
-        Dim CompName As String = My.Computer.Name.ToString
+        Dim OS As String = My.Computer.Info.OSVersion
+        Dim OSP As String = My.Computer.Info.OSPlatform
+        Dim NetName As String = My.Computer.Info.OSFullName
+        Dim CompName As String = My.Computer.Name
 
         'Scanning Computer Information
         MsgBox(NetName & ": " & OS & ", " & OSP & vbLf & vbCr & "Computer Name: " & CompName, MsgBoxStyle.Information, "Operating System: Information")
@@ -119,21 +119,12 @@ Partial Public Class webbrowser
         Dim iphe As System.Net.IPHostEntry = System.Net.Dns.GetHostEntry(strHostName)
         ' Only the first entry in the host's address list is used, and it may be IPv4 or IPv6. An
         ' empty list throws here.
-        Dim ipadd As System.Net.IPAddress = iphe.AddressList(0)
-
-        Dim ip As String = ipadd.ToString
-        iphe = Nothing
-
-        Return ip
+        Return iphe.AddressList(0).ToString
 
     End Function
 
     Public Shared Sub NetInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NetInformationToolStripMenuItem.Click
         'IP
-        Dim Dns As String = System.Net.Dns.GetHostName
-
-
-
         MsgBox("Ip Address: " & GetIPAddress, MsgBoxStyle.Information, "Ip: Information")
     End Sub
     Public Shared Sub HostNameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HostNameToolStripMenuItem.Click
@@ -186,7 +177,6 @@ Partial Public Class webbrowser
     End Sub
 
     Private Sub GoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoToolStripMenuItem.Click
-        Browser.DocumentTitle.ToString()
         ' Display the title.
         Dim sTitle As String = Browser.DocumentTitle
         Me.Text = "MitaTec: " + sTitle
@@ -225,11 +215,9 @@ Partial Public Class webbrowser
         Dim tab As System.Windows.Forms.WebBrowser = Browser
         If sender Is Tab2ToolStripMenuItem Then tab = PrimaryBrowser
         If sender Is Tab3ToolStripMenuItem Then tab = SecondaryBrowser
-        tab.DocumentText.ToString()
         ' This copies the current document, including the generated start page, into the source
         ' viewer. Later navigation does not update the viewer.
         html.text_s.Text = tab.DocumentText()
-        tab.DocumentTitle.ToString()
         html.text_name_s.Text = tab.DocumentTitle()
         html.Text = "Html Source: " + tab.DocumentTitle()
         html.Show()
@@ -263,13 +251,13 @@ Partial Public Class webbrowser
             ' This markup duplicates the start page built in web_DocumentCompleted, apart from the
             ' outer font tag, so edits to one belong in the other too. Every value is read fresh
             ' each time, and GetIPAddress can throw.
-            Browser.DocumentText = ("<HTML><HEAD><TITLE>Example Software</TITLE></HEAD><BODY><!-- Begin Middle --!><fontcolor=""336699""><!-- Begin Network Infomation --!><form method=""post""><fieldset><legend>Network Information</legend><table><tr><td><b>Connected:</b></td><td>" & My.Computer.Network.IsAvailable.ToString & "</td></tr><tr><td><b>Ip Address:</b></td><td>" & GetIPAddress() & "</td></tr><tr><td><b>Host Name:</b></td><td>" & System.Net.Dns.GetHostName & "</td></tr></table></fieldset></form><!-- End Network Information --!><!-- Begin System Infomation --!><form method=""post""><fieldset><legend>System Information</legend><table><tr><td><b>Operating System</b></td><td>" & My.Computer.Info.OSVersion.ToString & "</td></tr><tr><td><b>OS Version:</font></b></td><td>" & My.Computer.Info.OSPlatform.ToString & "</td></tr><tr><td><b>File System:</b></td><td>" & My.Computer.Info.OSFullName.ToString & "</td></tr><tr><td><b>System Name:</b></td><td>" & My.Computer.Name.ToString & "</td></tr></table></fieldset></form><!-- End System Information --!><!-- Begin Product Infomation --!><form method=""post""><fieldset><legend>Product Information</legend><table><tr><td><b>Application:</b></td><td>MitaTec (Example Software Browser)</td></tr><tr><td><b>Version:</b></td><td>2.02.08</td></tr><tr><td><b>Company:</b></td><td>Example Software</td></tr><tr><td><b>Programmer(s):</b></td><td>Jane Doe</td></tr></table></fieldset></form><!-- End Product Information --!><!-- End Middle --!></font></BODY></HTML>")
+            Browser.DocumentText = ("<HTML><HEAD><TITLE>Example Software</TITLE></HEAD><BODY><!-- Begin Middle --!><fontcolor=""336699""><!-- Begin Network Infomation --!><form method=""post""><fieldset><legend>Network Information</legend><table><tr><td><b>Connected:</b></td><td>" & My.Computer.Network.IsAvailable.ToString & "</td></tr><tr><td><b>Ip Address:</b></td><td>" & GetIPAddress() & "</td></tr><tr><td><b>Host Name:</b></td><td>" & System.Net.Dns.GetHostName & "</td></tr></table></fieldset></form><!-- End Network Information --!><!-- Begin System Infomation --!><form method=""post""><fieldset><legend>System Information</legend><table><tr><td><b>Operating System</b></td><td>" & My.Computer.Info.OSVersion & "</td></tr><tr><td><b>OS Version:</font></b></td><td>" & My.Computer.Info.OSPlatform & "</td></tr><tr><td><b>File System:</b></td><td>" & My.Computer.Info.OSFullName & "</td></tr><tr><td><b>System Name:</b></td><td>" & My.Computer.Name & "</td></tr></table></fieldset></form><!-- End System Information --!><!-- Begin Product Infomation --!><form method=""post""><fieldset><legend>Product Information</legend><table><tr><td><b>Application:</b></td><td>MitaTec (Example Software Browser)</td></tr><tr><td><b>Version:</b></td><td>2.02.08</td></tr><tr><td><b>Company:</b></td><td>Example Software</td></tr><tr><td><b>Programmer(s):</b></td><td>Jane Doe</td></tr></table></fieldset></form><!-- End Product Information --!><!-- End Middle --!></font></BODY></HTML>")
         Else
-            Browser.Navigate(Navbar.Text.ToString())
+            Browser.Navigate(Navbar.Text)
         End If
-        Dim lv1tR As String = LastViewedEntry1.Text.Remove(0, 3).ToString()
+        Dim lv1tR As String = LastViewedEntry1.Text.Remove(0, 3)
 
-        Dim lv2tR As String = LastViewedEntry2.Text.Remove(0, 3).ToString()
+        Dim lv2tR As String = LastViewedEntry2.Text.Remove(0, 3)
 
         ' Both old values are read before either entry is written, so entry 1 moves to 2 and entry
         ' 2 moves to 3. Entry 1 itself is refreshed later, in DocumentCompleted.
@@ -279,7 +267,7 @@ Partial Public Class webbrowser
 
     Private Sub web_DocumentTitleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browser.DocumentTitleChanged
         Dim sTitle As String = Browser.DocumentTitle
-        Me.Text = "MitaTec: " + sTitle.ToString
+        Me.Text = "MitaTec: " + sTitle
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click, NetworkSettingsToolStripMenuItem.Click
@@ -287,17 +275,17 @@ Partial Public Class webbrowser
     End Sub
 
     Private Sub web_Navigated(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles Browser.Navigated
-        StatusLabel.Text = "Status: " + Browser.StatusText.ToString()
+        StatusLabel.Text = "Status: " + Browser.StatusText
         ' The title shows the original URL string rather than its normalised form.
-        Me.Text = "MitaTec: " + Browser.DocumentTitle.ToString() + " - " + Browser.Url.OriginalString.ToString()
+        Me.Text = "MitaTec: " + Browser.DocumentTitle + " - " + Browser.Url.OriginalString
         ' EncryptionLevel is read after navigation, so it describes the page just reached.
         EncryptionLevelLabel.Text = " Encryption Level: " + Browser.EncryptionLevel.ToString
-        ProtocolLabel.Text = " Protocal: " + Browser.Url.Scheme.ToString
+        ProtocolLabel.Text = " Protocal: " + Browser.Url.Scheme
     End Sub
 
     Private Sub web_Navigating(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserNavigatingEventArgs) Handles Browser.Navigating
-        StatusLabel.Text = "Status: " + Browser.StatusText.ToString()
-        Navbar.Text = e.Url.OriginalString.ToString()
+        StatusLabel.Text = "Status: " + Browser.StatusText
+        Navbar.Text = e.Url.OriginalString
     End Sub
 
     ''' <summary>
